@@ -9,7 +9,6 @@ Public Class Form4
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         On Error Resume Next
-        Dim s As New SmsMessage
         Dim snum As New Sms
         Dim snum1 As New SmsAddress
         Dim outlooksmspower As New NotificationProviderSpecificData
@@ -43,6 +42,8 @@ Public Class Form4
             ' Trimming can make a part shorter than 160 characters.
             getx = getx.Trim
             If RadioButton1.Checked = True Then
+                ' A new message for each part, so each part goes to the number once.
+                Dim s As New SmsMessage
                 s.RequestDeliveryReport = CheckBox1.Checked
                 s.Body = getx
                 s.To.Add(New Recipient("SMS", nummerx))

@@ -142,6 +142,11 @@ Module Module1
     Public f3 As Form
     Public f8 As Form
     Public f10 As Form
+    Public ant As Boolean
+    Public Sprache As Integer
+    Public color1, color2, colorx As Color
+    Public oldscreen As Microsoft.WindowsCE.Forms.ScreenOrientation
+    Public Pfad As String
     ''' <summary>
     ''' The start form is shown modally; the program ends when it closes.
     ''' </summary>
@@ -149,6 +154,36 @@ Module Module1
 
         Dim Form As New Form9
         Form.ShowDialog()
+    End Sub
+    ''' <summary>
+    ''' The program's folder, ending in a separator; the saved settings and messages are kept there.
+    ''' </summary>
+    Function apath() As String
+        Return IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location) & IO.Path.DirectorySeparatorChar
+    End Function
+    ''' <summary>
+    ''' sprache.txt holds 0 for German, any other value for English; no file means German.
+    ''' </summary>
+    Sub readSprache()
+        On Error Resume Next
+        Sprache = 0
+        Sprache = IO.File.ReadAllLines(apath() & "sprache.txt")(0)
+    End Sub
+    ''' <summary>
+    ''' color.txt holds the button colour and the text colour by name; no file means the default colours.
+    ''' </summary>
+    Sub lesencolor()
+        On Error Resume Next
+        Dim z() As String = {"Control", "ControlText"}
+        z = IO.File.ReadAllLines(apath() & "color.txt")
+        color1 = Color.FromName(z(0))
+        color2 = Color.FromName(z(1))
+    End Sub
+    ''' <summary>
+    ''' 11 shows the wait cursor, 0 the normal one.
+    ''' </summary>
+    Sub mouse(ByVal x As Integer)
+        If x = 11 Then Cursor.Current = Cursors.WaitCursor Else Cursor.Current = Cursors.Default
     End Sub
     Sub helpmsg()
         Dim ueber As Object
