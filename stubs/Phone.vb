@@ -50,10 +50,9 @@ Namespace Microsoft.WindowsMobile.PocketOutlook
     End Class
 
     Public Class Recipient
-        Public ReadOnly Name, Address As String
+        Public ReadOnly Address As String
 
         Sub New(ByVal name As String, ByVal address As String)
-            Me.Name = name
             Me.Address = address
         End Sub
     End Class
