@@ -10,12 +10,16 @@ Friend Module Telefon
         Return Path.Combine(If(Environment.GetEnvironmentVariable("PHONE_DIR"), ""), name)
     End Function
 
-    ' Each line of a file, split at the first count - 1 semicolons; no file gives no lines.
+    ' Each line of a file as count fields, split at the first count - 1 semicolons, missing fields
+    ' Nothing; no file gives no lines.
     Function Zeilen(ByVal name As String, ByVal count As Integer) As List(Of String())
         Dim liste As New List(Of String())
         If Not File.Exists(Datei(name)) Then Return liste
         For Each zeile As String In File.ReadAllLines(Datei(name))
-            If zeile <> "" Then liste.Add(zeile.Split(New Char() {";"c}, count))
+            If zeile = "" Then Continue For
+            Dim felder As String() = zeile.Split(New Char() {";"c}, count)
+            Array.Resize(felder, count)
+            liste.Add(felder)
         Next
         Return liste
     End Function
@@ -36,7 +40,6 @@ Namespace Microsoft.WindowsMobile.PocketOutlook
 
         Sub New()
             For Each f As String() In Zeilen("contacts.txt", 10)
-                Array.Resize(f, 10)
                 Items.Add(New Contact With {.FileAs = f(0), .AssistantTelephoneNumber = f(1), .Business2TelephoneNumber = f(2),
                     .BusinessTelephoneNumber = f(3), .CompanyTelephoneNumber = f(4), .Home2TelephoneNumber = f(5),
                     .HomeTelephoneNumber = f(6), .MobileTelephoneNumber = f(7), .PagerNumber = f(8), .RadioTelephoneNumber = f(9)})
@@ -82,7 +85,6 @@ Namespace InTheHand.WindowsMobile.PocketOutlook
 
         Sub New()
             For Each f As String() In Zeilen("inbox.txt", 2)
-                Array.Resize(f, 2)
                 Inbox.Add(New Global.Microsoft.WindowsMobile.PocketOutlook.SmsMessage With {
                     .From = New Global.Microsoft.WindowsMobile.PocketOutlook.Recipient(f(0), f(0)), .Body = f(1)})
             Next

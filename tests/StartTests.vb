@@ -30,8 +30,9 @@ Public Class StartTests
     <InlineData(0, -1)>
     Sub TrialExpiredOrCopiesDifferEndsProgram(ByVal tage1 As Integer, ByVal tage2 As Integer)
         Neu()
-        Schluessel()(0).SetValue("10", Datum(tage1))
-        Schluessel()(1).SetValue("10", Datum(tage2))
+        Dim k = Schluessel()
+        k(0).SetValue("10", Datum(tage1))
+        k(1).SetValue("10", Datum(tage2))
         ' Its own thread, as Application.Exit leaves the thread it ends unable to show forms again.
         Dim programm As New Threading.Thread(Sub() Ablauf(Sub()
                                                                Try
