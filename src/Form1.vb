@@ -23,6 +23,7 @@ Public Class Form1
         For Each Kontakt In Kontakte.Contacts.Items
             Me.ListBox1.Items.Add(Kontakt.FileAs)
         Next
+        Kontakte.Dispose()
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click

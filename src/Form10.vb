@@ -37,7 +37,8 @@ Public Class Form10
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         On Error Resume Next
-        ' As in Form3, with nothing selected nummerx keeps its previous value and Form8 still opens.
+        ' As in Form3, with nothing selected Form8 stays closed, so no earlier number is used.
+        If Me.ListBox1.SelectedIndex < 0 Then Exit Sub
         nummerx = Posteingang.SmsAccount.Inbox(Me.ListBox1.SelectedIndex).From.Address
         ant = True
         f8 = New Form8

@@ -49,6 +49,7 @@ Public Class Form3
         If mobil <> "" Then Me.ListBox1.Items.Add(mobil)
         If pager <> "" Then Me.ListBox1.Items.Add(pager)
         If funk <> "" Then Me.ListBox1.Items.Add(funk)
+        Kontakte.Dispose()
         ' The scroll position is used directly as the list index when it changes.
         Me.VScrollBar1.Maximum = Me.ListBox1.Items.Count
         Me.VScrollBar1.Height = Me.ListBox1.Height
@@ -63,8 +64,8 @@ Public Class Form3
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         On Error Resume Next
         Dim auswahl As Object = Me.ListBox1.SelectedIndex
-        ' With nothing selected the index is -1 and the lookup fails. nummerx then keeps its
-        ' previous value, and Form8 still opens.
+        ' With nothing selected the index is -1: Form8 stays closed, so no earlier number is used.
+        If auswahl < 0 Then Exit Sub
         nummerx = Me.ListBox1.Items(auswahl).ToString
         f8 = New Form8
         f8.Show()

@@ -32,7 +32,12 @@ End Module
 
 Namespace Microsoft.WindowsMobile.PocketOutlook
     Public Class OutlookSession
+        Implements IDisposable
         Public ReadOnly Contacts As New ContactFolder
+
+        ' The phone's session holds native handles; the text files leave nothing to release.
+        Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ContactFolder

@@ -12,6 +12,8 @@ Public Class SmsTests
         kontakt.MenuItem2.PerformClick()
         Dim nummer As Form3 = f3
         Assert.Equal({"+49 (30) 123-45", "0170 1"}, nummer.ListBox1.Items.Cast(Of String)())
+        nummer.MenuItem2.PerformClick()
+        Assert.Empty(Application.OpenForms.OfType(Of Form8)())
         nummer.ListBox1.SelectedIndex = 0
         nummer.MenuItem2.PerformClick()
         Dim nachricht As Form8 = f8
@@ -74,6 +76,8 @@ Public Class SmsTests
         Dim eingang As New Form10
         f10 = eingang
         eingang.Show()
+        eingang.MenuItem2.PerformClick()
+        Assert.Empty(Application.OpenForms.OfType(Of Form8)())
         eingang.ListBox1.SelectedIndex = 1
         Assert.Equal("Zweite", eingang.Label1.Text)
         eingang.MenuItem2.PerformClick()
