@@ -23,7 +23,6 @@ Public Class Form9
     ''' </summary>
     Private Sub Form9_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
-        Dim i As Integer
         cerun501.app = "Touch SMS"
         cerun501.exe = "touch sms.exe"
         cerun501.ver = "1.4.1"
@@ -61,7 +60,6 @@ Public Class Form9
     ''' non-zero position counts as True.
     ''' </summary>
     Sub buttons()
-        Dim cx As Color = colorx
         Dim i
         For i = 0 To Me.Controls.Count - 1
             If InStr(Me.Controls(i).Name, "Button") Then
@@ -121,7 +119,6 @@ Public Class Form9
     End Sub
     Sub farbe()
 
-        Dim cx As Color = colorx
         Dim i
         For i = 0 To Me.Controls.Count - 1
             If InStr(Me.Controls(i).Name, "Button") Then
@@ -144,7 +141,7 @@ Module Module1
     Public f10 As Form
     Public ant As Boolean
     Public Sprache As Integer
-    Public color1, color2, colorx As Color
+    Public color1, color2 As Color
     Public oldscreen As Microsoft.WindowsCE.Forms.ScreenOrientation
     Public Pfad As String
     ''' <summary>
