@@ -27,18 +27,17 @@ Public Class Form4
         nummerx = Replace(nummerx, "-", "")
         nummerx = Replace(nummerx, " ", "")
         snum1.Address = nummerx.ToString()
-10:     mouse(11)
+        mouse(11)
         ' Counts parts rounded up: 161 characters give 2 parts; an empty text gives 0 parts, and
         ' nothing is sent.
         Dim smscount As Object = Len(msgtext) \ 160
         Dim smscount1 As Object = Len(msgtext) Mod 160
         If smscount1 > 0 Then smscount = smscount + 1
-        Dim smscount2 As Object = smscount
         Dim x
-        For x = 0 To (smscount2 - 1)
+        For x = 0 To (smscount - 1)
             ' Mid is 1-based, so part x starts at x*160+1, e.g. character 161 for the second part.
             Dim anz As Object = x * 160 + 1
-            Dim getx As String = Mid(msgtext.ToString(), anz, 160)
+            Dim getx As String = Mid(msgtext, anz, 160)
             ' Trimming can make a part shorter than 160 characters.
             getx = getx.Trim
             If RadioButton1.Checked = True Then
@@ -60,16 +59,16 @@ Public Class Form4
             helpmsg()
         Else
             If Sprache = 0 Then
-                If smscount2 = 1 Then
+                If smscount = 1 Then
                     Label1.Text = "Es wurde 1 SMS versendet."
                 Else
-                    Label1.Text = "Es wurden " & smscount2 & " SMS versendet."
+                    Label1.Text = "Es wurden " & smscount & " SMS versendet."
                 End If
             Else
-                If smscount2 = 1 Then
+                If smscount = 1 Then
                     Label1.Text = "It sent 1 SMS."
                 Else
-                    Label1.Text = "It sent " & smscount2 & " SMS."
+                    Label1.Text = "It sent " & smscount & " SMS."
                 End If
             End If
             Timer1.Enabled = True
@@ -111,9 +110,7 @@ Public Class Form4
         Dim anzahl As Object = Len(msgtext) \ 160
         Dim anzahl1 As Object = Len(msgtext) Mod 160
         If anzahl1 > 0 Then anzahl = anzahl + 1
-        Dim anzahl2
-        anzahl2 = anzahl
-        Label1.Text = anzahl2 & " SMS."
+        Label1.Text = anzahl & " SMS."
     End Sub
     Sub initsprache()
         If Sprache = 0 Then Exit Sub
